@@ -1127,4 +1127,16 @@ Partial Public Class frmUSB
         Me.Button16.TabStop = False
     End Sub
 
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+        Me.ScriptWindow.Cut()
+    End Sub
+
+    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+        Me.ScriptWindow.Copy()
+    End Sub
+
+    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+        Me.ScriptWindow.Paste()
+    End Sub
+
 End Class

@@ -36,4 +36,19 @@ Public Class MainWindowTests
         Assert.Equal("Wire Size" & vbLf & vbLf & "This is the thickness of your wire" & vbLf & "or the pitch you wish the feeder" & vbLf & "arm to move each wind.",
                      form.ToolTip1.GetToolTip(form.ADwiresize2))
     End Sub
+
+    <Fact>
+    Public Sub ScriptWindowMenuCutsAndPastesTheSelection()
+        Dim form As New SELMEDOR.frmUSB()
+        form.ScriptWindow.Text = "SPEED 300 WINDS 100"
+        form.ScriptWindow.Select(0, 10)
+
+        form.ToolStripMenuItem1.PerformClick()
+        Assert.Equal("WINDS 100", form.ScriptWindow.Text)
+
+        form.ScriptWindow.Select(6, 0)
+        form.ToolStripMenuItem3.PerformClick()
+        'Mono's RichTextBox ends the rich text it pastes with a line break.
+        Assert.Equal("WINDS SPEED 300 100", form.ScriptWindow.Text.TrimEnd())
+    End Sub
 End Class
