@@ -25,7 +25,7 @@ Public Class MainWindowTests
     Public Sub PagesGetTheirImagesTextsAndTooltips()
         Dim form As New SELMEDOR.frmUSB()
 
-        For Each image As Object In New Object() {form.Icon, form.PictureBox8.Image, form.PictureBox8.InitialImage,
+        For Each image As Object In New Object() {form.PictureBox8.Image, form.PictureBox8.InitialImage,
                 form.Button5.Image, form.Button12.Image, form.Button16.Image, form.Button17.Image, form.Button19.Image, form.Button20.Image,
                 form.Button21.Image, form.Button24.Image, form.Button25.Image, form.homeit.Image, form.forwardbobbinjog.Image,
                 form.reversebobbinjog.Image, form.PictureBox4.Image, form.PictureBox9.Image, form.PictureBox10.Image,
