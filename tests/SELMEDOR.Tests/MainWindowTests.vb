@@ -19,6 +19,10 @@ Public Class MainWindowTests
         Assert.Equal("CNC Design Ltd CNC Coil Winder for ARM Controller V3.2 2016", form.Text)
         Assert.Equal(New String() {"Automated Coil Winding", "Standard Script Engine", "Manual Winding Mode", "Settings/Diagnostics", "Keyboard Mapping", "Import Tools", "Firmware Upgrade"},
                      form.TabControl2.TabPages.Cast(Of System.Windows.Forms.TabPage)().Select(Function(page) page.Text).ToArray())
+
+        'Closing the window releases its timers, tooltips and menus.
+        form.Dispose()
+        Assert.False(form.Timer1.Enabled)
     End Sub
 
     <Fact>
